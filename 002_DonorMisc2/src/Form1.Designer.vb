@@ -32,10 +32,10 @@ Partial Class Form1
         Dim DZipLabel As System.Windows.Forms.Label
         Dim DYrFirstLabel As System.Windows.Forms.Label
         Dim DContactLabel As System.Windows.Forms.Label
-        Me.DonorDBDataSet = New DonorMisc2.DonorDBDataSet()
+        Me.DonorDBDataSet = New DonorMisc3.DonorDBDataSet()
         Me.DonorBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DonorTableAdapter = New DonorMisc2.DonorDBDataSetTableAdapters.DonorTableAdapter()
-        Me.TableAdapterManager = New DonorMisc2.DonorDBDataSetTableAdapters.TableAdapterManager()
+        Me.DonorTableAdapter = New DonorMisc3.DonorDBDataSetTableAdapters.DonorTableAdapter()
+        Me.TableAdapterManager = New DonorMisc3.DonorDBDataSetTableAdapters.TableAdapterManager()
         Me.DonorBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton()
@@ -89,7 +89,7 @@ Partial Class Form1
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.DonorTableAdapter = Me.DonorTableAdapter
-        Me.TableAdapterManager.UpdateOrder = DonorMisc2.DonorDBDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UpdateOrder = DonorMisc3.DonorDBDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'DonorBindingNavigator
         '
@@ -371,10 +371,10 @@ Partial Class Form1
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents DonorDBDataSet As DonorMisc2.DonorDBDataSet
+    Friend WithEvents DonorDBDataSet As DonorMisc3.DonorDBDataSet
     Friend WithEvents DonorBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DonorTableAdapter As DonorMisc2.DonorDBDataSetTableAdapters.DonorTableAdapter
-    Friend WithEvents TableAdapterManager As DonorMisc2.DonorDBDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents DonorTableAdapter As DonorMisc3.DonorDBDataSetTableAdapters.DonorTableAdapter
+    Friend WithEvents TableAdapterManager As DonorMisc3.DonorDBDataSetTableAdapters.TableAdapterManager
     Friend WithEvents DonorBindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel

@@ -222,7 +222,7 @@ Namespace DonorDBDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = Global.DonorMisc3.My.MySettings.Default.DonorDBConnectionString
+            Me._connection.ConnectionString = Global.My.MySettings.Default.DonorDBConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
