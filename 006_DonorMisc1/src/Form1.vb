@@ -9,7 +9,11 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono's DataGridView moves onto its new-row placeholder when the first rows arrive, and adds a
+        ' blank donor there; the placeholder stays away while the donors load.
+        Me.DonorDataGridView.AllowUserToAddRows = False
         Me.DonorTableAdapter.Fill(Me.DonorDBDataSet.Donor)
+        Me.DonorDataGridView.AllowUserToAddRows = True
 
     End Sub
 End Class
