@@ -91,7 +91,8 @@ Namespace DonorDBDataSetTableAdapters
                     order = New Global.System.Data.DataRowState() {Global.System.Data.DataRowState.Added, Global.System.Data.DataRowState.Modified, Global.System.Data.DataRowState.Deleted}
                 End If
                 For Each state As Global.System.Data.DataRowState In order
-                    Dim rows() As Global.System.Data.DataRow = dataSet.Donor.Select(Nothing, Nothing, CType(state, Global.System.Data.DataViewRowState))
+                    'A row inserted or updated here turns Modified when the adapter reads it back: it is not written twice.
+                    Dim rows() As Global.System.Data.DataRow = dataSet.Donor.Select(Nothing, Nothing, CType(state, Global.System.Data.DataViewRowState)).Except(written).ToArray
                     If (rows.Length > 0) Then
                         result = (result + Me._donorTableAdapter.Update(rows))
                         written.AddRange(rows)

@@ -1,0 +1,95 @@
+Imports test1dno.basicPayDataSetTableAdapters
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' What the tests share: the rows they put in the test databases through the programs' own adapters,
+' and the programs' windows, shown and worked as a user would.
+Module Fixtures
+
+    Sub New()
+        UseTestSettings(Reflection.Assembly.Load("App").GetType("My.MySettings"))
+        UseTestSettings(GetType(payTableAdapter).Assembly.GetType("test1dno.My.MySettings"))
+    End Sub
+
+    ' The test host has no entry assembly, so Mono's settings provider can't find Tests.dll.config:
+    ' its applicationSettings are handed to the settings class, as the provider does for a program.
+    Sub UseTestSettings(settingsClass As Type)
+        Dim settings = CType(settingsClass.GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim section = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/" & settingsClass.FullName), Configuration.ClientSettingsSection)
+        For Each setting As Configuration.SettingElement In section.Settings
+            settings(setting.Name) = setting.Value.ValueXml.InnerText
+        Next
+    End Sub
+
+    Sub SetDonors(ParamArray ids As String())
+        Dim adapter As New DonorTableAdapter()
+        Dim table = adapter.GetData()
+        For Each row As DataRow In table.Rows
+            row.Delete()
+        Next
+        adapter.Update(table)
+        For Each id In ids
+            adapter.Insert(id, "Name " & id, "1 Main St", "Town", "ST", "12345", "2001", "Contact " & id)
+        Next
+    End Sub
+
+    Function SavedDonors() As DonorDBDataSet.DonorDataTable
+        Return New DonorTableAdapter().GetData()
+    End Function
+
+    Function SavedIds() As String()
+        Return SavedDonors().Select(Function(row) row.DIdno).OrderBy(Function(id) id).ToArray()
+    End Function
+
+    Sub ClearPay()
+        Dim adapter As New payTableAdapter()
+        Dim table = adapter.GetData()
+        For Each row As DataRow In table.Rows
+            row.Delete()
+        Next
+        adapter.Update(table)
+    End Sub
+
+    Function Shown(Of T As {Form, New})() As T
+        Dim window As New T()
+        window.Show()
+        Application.DoEvents()
+        Return window
+    End Function
+
+    Function Find(Of T As Control)(window As Form, name As String) As T
+        Return CType(window.Controls.Find(name, True)(0), T)
+    End Function
+
+    Function Source(window As Form) As BindingSource
+        Return Find(Of BindingNavigator)(window, "DonorBindingNavigator").BindingSource
+    End Function
+
+    Sub Click(window As Form, item As String)
+        Find(Of BindingNavigator)(window, "DonorBindingNavigator").Items(item).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ' Types into a box and leaves it, so that its binding writes the text to the donor.
+    Sub Type(window As Form, box As String, text As String)
+        Dim typedInto = Find(Of TextBox)(window, box)
+        typedInto.Text = text
+        typedInto.DataBindings("Text").WriteValue()
+    End Sub
+
+    ' Adds N1 and N2, renames D2, deletes D3 and clicks Save, all through the window's navigator and boxes.
+    Sub AddChangeDeleteAndSave(window As Form)
+        For Each id In {"N1", "N2"}
+            Click(window, "BindingNavigatorAddNewItem")
+            Click(window, "BindingNavigatorMoveLastItem") ' Mono's Add new stays on the current donor
+            Type(window, "DIdnoTextBox", id)
+        Next
+        Click(window, "BindingNavigatorMoveFirstItem")
+        Click(window, "BindingNavigatorMoveNextItem")
+        Type(window, "DNameTextBox", "Changed")
+        Click(window, "BindingNavigatorMoveNextItem")
+        Click(window, "BindingNavigatorDeleteItem")
+        Click(window, "DonorBindingNavigatorSaveItem")
+    End Sub
+
+End Module
