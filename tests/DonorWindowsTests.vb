@@ -37,6 +37,17 @@ Public Class DonorWindowsTests
     End Sub
 
     <Fact>
+    Public Sub DonorMisc1AddsTheFirstDonorToAnEmptyDatabase()
+        SetDonors()
+        Using window = Shown(Of DonorMisc1.Form1)()
+            Click(window, "BindingNavigatorAddNewItem")
+            Type(window, "DIdnoTextBox1", "F1")
+            Click(window, "DonorBindingNavigatorSaveItem")
+        End Using
+        Assert.Equal({"F1"}, SavedIds())
+    End Sub
+
+    <Fact>
     Public Sub DonorMisc2LoadsEveryDonorIntoItsBoxes()
         SetDonors("D1", "D2")
         Using window = Shown(Of DonorMisc2.Form1)()
