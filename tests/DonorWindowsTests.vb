@@ -28,12 +28,7 @@ Public Class DonorWindowsTests
 
     <Fact>
     Public Sub DonorMisc1SavesAddedChangedAndDeletedDonors()
-        SetDonors("D1", "D2", "D3")
-        Using window = Shown(Of DonorMisc1.Form1)()
-            AddChangeDeleteAndSave(window)
-        End Using
-        Assert.Equal({"D1", "D2", "N1", "N2"}, SavedIds())
-        Assert.Equal("Changed", SavedDonors().FindByDIdno("D2").DName)
+        AssertSavesAddedChangedAndDeletedDonors(Of DonorMisc1.Form1)()
     End Sub
 
     <Fact>
@@ -70,12 +65,7 @@ Public Class DonorWindowsTests
 
     <Fact>
     Public Sub DonorMisc2SavesAddedChangedAndDeletedDonors()
-        SetDonors("D1", "D2", "D3")
-        Using window = Shown(Of DonorMisc2.Form1)()
-            AddChangeDeleteAndSave(window)
-        End Using
-        Assert.Equal({"D1", "D2", "N1", "N2"}, SavedIds())
-        Assert.Equal("Changed", SavedDonors().FindByDIdno("D2").DName)
+        AssertSavesAddedChangedAndDeletedDonors(Of DonorMisc2.Form1)()
     End Sub
 
 End Class

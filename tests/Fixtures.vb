@@ -77,7 +77,17 @@ Module Fixtures
         typedInto.DataBindings("Text").WriteValue()
     End Sub
 
-    ' Adds N1 and N2, renames D2, deletes D3 and clicks Save, all through the window's navigator and boxes.
+    ' Adds N1 and N2, renames D2, deletes D3 and clicks Save, all through the window's navigator and boxes;
+    ' then DonorDB holds exactly that.
+    Sub AssertSavesAddedChangedAndDeletedDonors(Of T As {Form, New})()
+        SetDonors("D1", "D2", "D3")
+        Using window = Shown(Of T)()
+            AddChangeDeleteAndSave(window)
+        End Using
+        Assert.Equal({"D1", "D2", "N1", "N2"}, SavedIds())
+        Assert.Equal("Changed", SavedDonors().FindByDIdno("D2").DName)
+    End Sub
+
     Sub AddChangeDeleteAndSave(window As Form)
         For Each id In {"N1", "N2"}
             Click(window, "BindingNavigatorAddNewItem")
