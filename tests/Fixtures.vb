@@ -23,11 +23,7 @@ Module Fixtures
 
     Sub SetDonors(ParamArray ids As String())
         Dim adapter As New DonorTableAdapter()
-        Dim table = adapter.GetData()
-        For Each row As DataRow In table.Rows
-            row.Delete()
-        Next
-        adapter.Update(table)
+        adapter.Update(AllDeleted(adapter.GetData()))
         For Each id In ids
             adapter.Insert(id, "Name " & id, "1 Main St", "Town", "ST", "12345", "2001", "Contact " & id)
         Next
@@ -43,12 +39,16 @@ Module Fixtures
 
     Sub ClearPay()
         Dim adapter As New payTableAdapter()
-        Dim table = adapter.GetData()
+        adapter.Update(AllDeleted(adapter.GetData()))
+    End Sub
+
+    ' Marks every row of the table deleted, for its adapter's Update to remove them.
+    Function AllDeleted(Of T As DataTable)(table As T) As T
         For Each row As DataRow In table.Rows
             row.Delete()
         Next
-        adapter.Update(table)
-    End Sub
+        Return table
+    End Function
 
     Function Shown(Of T As {Form, New})() As T
         Dim window As New T()

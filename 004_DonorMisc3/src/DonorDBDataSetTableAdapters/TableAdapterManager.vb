@@ -103,7 +103,7 @@ Namespace DonorDBDataSetTableAdapters
                     row.AcceptChanges
                 Next
                 Return result
-            Catch ex As Global.System.Exception
+            Catch
                 workTransaction.Rollback
                 If (Not (backupDataSet) Is Nothing) Then
                     dataSet.Clear
