@@ -6,7 +6,7 @@ Public Class DonorWindowsTests
         SetDonors("D1", "D2", "D3")
         Using window = Shown(Of DonorMisc1.Form1)()
             Dim grid = Find(Of DataGridView)(window, "DonorDataGridView")
-            Assert.Equal(4, grid.Rows.Count) ' three donors and the row for a new one
+            Assert.Equal(3, grid.Rows.Count)
             Assert.Equal({"D1", "D2", "D3"}, Enumerable.Range(0, 3).Select(Function(i) CStr(grid.Rows(i).Cells(0).Value)))
             Assert.Equal("D1", Find(Of TextBox)(window, "DIdnoTextBox").Text)
             Assert.Equal("Contact D1", Find(Of TextBox)(window, "DContactTextBox").Text)

@@ -77,8 +77,8 @@ Module Fixtures
         typedInto.DataBindings("Text").WriteValue()
     End Sub
 
-    ' Adds N1 and N2, renames D2, deletes D3 and clicks Save, all through the window's navigator and boxes;
-    ' then DonorDB holds exactly that.
+    ' Deletes D3, the last donor, adds N1 and N2, renames D2 and clicks Save, all through the window's
+    ' navigator and boxes; then DonorDB holds exactly that.
     Sub AssertSavesAddedChangedAndDeletedDonors(Of T As {Form, New})()
         SetDonors("D1", "D2", "D3")
         Using window = Shown(Of T)()
@@ -89,6 +89,8 @@ Module Fixtures
     End Sub
 
     Sub AddChangeDeleteAndSave(window As Form)
+        Click(window, "BindingNavigatorMoveLastItem")
+        Click(window, "BindingNavigatorDeleteItem")
         For Each id In {"N1", "N2"}
             Click(window, "BindingNavigatorAddNewItem")
             Click(window, "BindingNavigatorMoveLastItem") ' Mono's Add new stays on the current donor
@@ -97,8 +99,6 @@ Module Fixtures
         Click(window, "BindingNavigatorMoveFirstItem")
         Click(window, "BindingNavigatorMoveNextItem")
         Type(window, "DNameTextBox", "Changed")
-        Click(window, "BindingNavigatorMoveNextItem")
-        Click(window, "BindingNavigatorDeleteItem")
         Click(window, "DonorBindingNavigatorSaveItem")
     End Sub
 

@@ -9,11 +9,10 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Mono's DataGridView moves onto its new-row placeholder when the first rows arrive, and adds a
-        ' blank donor there; the placeholder stays away while the donors load, and while there are none.
+        ' Mono's DataGridView moves onto its new-row placeholder when the first rows arrive or the last is
+        ' deleted, and adds a blank donor there; the placeholder stays off (the navigator adds donors).
         Me.DonorDataGridView.AllowUserToAddRows = False
         Me.DonorTableAdapter.Fill(Me.DonorDBDataSet.Donor)
-        Me.DonorDataGridView.AllowUserToAddRows = (Me.DonorDBDataSet.Donor.Count > 0)
 
     End Sub
 End Class
