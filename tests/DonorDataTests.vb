@@ -55,17 +55,18 @@ Public Class DonorDataTests
         Dim manager As New TableAdapterManager() With {.DonorTableAdapter = New DonorTableAdapter()}
         manager.DonorTableAdapter.Fill(data.Donor)
         data.Donor.FindByDIdno("D1").DIdno = "X1"
+        data.Donor.AddDonorRow("N1", "New", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         data.Donor.AddDonorRow("D1", "Second", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
 
-        ' Inserting first meets the D1 that is still saved: the whole call is undone.
+        ' Inserting first meets the D1 that is still saved: the whole call is undone, N1 still to be added.
         manager.UpdateOrder = TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         Assert.Throws(Of SqlException)(Function() manager.UpdateAll(data))
         Assert.Equal({"D1"}, SavedIds())
         Assert.Equal("Name D1", SavedDonors().FindByDIdno("D1").DName)
 
         manager.UpdateOrder = TableAdapterManager.UpdateOrderOption.UpdateInsertDelete
-        Assert.Equal(2, manager.UpdateAll(data))
-        Assert.Equal({"D1", "X1"}, SavedIds())
+        Assert.Equal(3, manager.UpdateAll(data))
+        Assert.Equal({"D1", "N1", "X1"}, SavedIds())
         Assert.Equal("Second", SavedDonors().FindByDIdno("D1").DName)
     End Sub
 

@@ -24,6 +24,7 @@ Public Class PayTests
         ClearPay()
         Dim adapter As New payTableAdapter()
         Assert.Equal(1, adapter.Insert("P1", "Ann", "H", 12.5D, 40S, Nothing))
+        Assert.Throws(Of SqlClient.SqlException)(Function() adapter.Insert("P2345", "Longer than idno", Nothing, Nothing, Nothing, Nothing))
         Dim saved = adapter.GetData().FindByidno("P1")
         Assert.Equal(12.5D, saved.payperhr)
         Assert.Equal(40S, saved.hours)

@@ -46,7 +46,9 @@ Public Class Catalogs
             Dim connection As New SqliteConnection("Data Source=" & file & ";Default Timeout=30;Pooling=False")
             connection.Open()
             If isNew Then
-                For Each statement In SqlText.Split(SqlText.Rewrite(System.IO.File.ReadAllText(_scripts(catalog))))
+                ' SQL Server refuses a string longer than its column's declared length; a CHECK has SQLite refuse it too.
+                Dim schema = Regex.Replace(SqlText.Rewrite(System.IO.File.ReadAllText(_scripts(catalog))), "\[(\w+)\]\s+N?(?:VAR)?CHAR\s*\(\s*(\d+)\s*\)[^,\r\n]*", "$& CHECK (length([$1]) <= $2)", RegexOptions.IgnoreCase)
+                For Each statement In SqlText.Split(schema)
                     Using command = connection.CreateCommand()
                         command.CommandText = statement
                         command.ExecuteNonQuery()

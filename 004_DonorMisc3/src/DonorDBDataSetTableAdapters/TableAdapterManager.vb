@@ -80,6 +80,7 @@ Namespace DonorDBDataSetTableAdapters
             Dim workTransaction As Global.System.Data.SqlClient.SqlTransaction = workConnection.BeginTransaction
             Dim adapter As Global.System.Data.SqlClient.SqlDataAdapter = Me._donorTableAdapter.Adapter
             Dim written As New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
+            Dim added() As Global.System.Data.DataRow = dataSet.Donor.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
             Me._donorTableAdapter.Transaction = workTransaction
             adapter.AcceptChangesDuringUpdate = false
             Try 
@@ -105,6 +106,11 @@ Namespace DonorDBDataSetTableAdapters
                 Return result
             Catch
                 workTransaction.Rollback
+                'An added row that the adapter read back turned Modified: it is added again, to be inserted on the next call.
+                For Each row As Global.System.Data.DataRow In added
+                    row.AcceptChanges
+                    row.SetAdded
+                Next
                 If (Not (backupDataSet) Is Nothing) Then
                     dataSet.Clear
                     dataSet.Merge(backupDataSet)
