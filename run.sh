@@ -5,16 +5,16 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 case "${1:-}" in
-  DonorMisc1) program=006_DonorMisc1/src/bin/Debug/net48/DonorMisc1.exe ;;
-  DonorMisc2) program=002_DonorMisc2/src/bin/Debug/net48/DonorMisc2.exe ;;
-  test1dno) program=005_test1dno/src/bin/Debug/net48/test1dno.exe ;;
+  DonorMisc1) program=DonorMisc1/bin/Debug/net48/DonorMisc1.exe ;;
+  DonorMisc2) program=DonorMisc2/bin/Debug/net48/DonorMisc2.exe ;;
+  test1dno) program=test1dno/bin/Debug/net48/test1dno.exe ;;
   *) echo "usage: ./run.sh DonorMisc1|DonorMisc2|test1dno" >&2; exit 2 ;;
 esac
 dotnet build Donors.slnx -nologo -v q > /dev/null
 if ! (exec 3<> /dev/tcp/127.0.0.1/14330) 2> /dev/null; then
   mkdir -p data
   nohup dotnet stubs/sqlserver/bin/Debug/net10.0/sqlserver.dll 14330 data \
-    004_DonorMisc3/src/DonorDB.sql 005_test1dno/src/basicPay.sql >> data/sqlserver.log 2>&1 &
+    DonorMisc3/DonorDB.sql test1dno/basicPay.sql >> data/sqlserver.log 2>&1 &
   for _ in $(seq 100); do
     (exec 3<> /dev/tcp/127.0.0.1/14330) 2> /dev/null && break
     sleep 0.2

@@ -6,7 +6,7 @@ cd "$(dirname "$0")"
 dotnet build Donors.slnx -nologo -v q
 data=$(mktemp -d)
 dotnet stubs/sqlserver/bin/Debug/net10.0/sqlserver.dll 14331 "$data" \
-  004_DonorMisc3/src/DonorDB.sql 005_test1dno/src/basicPay.sql > "$data/sqlserver.log" 2>&1 &
+  DonorMisc3/DonorDB.sql test1dno/basicPay.sql > "$data/sqlserver.log" 2>&1 &
 pids=$!
 xvfb=
 if [ -z "${DISPLAY:-}" ]; then

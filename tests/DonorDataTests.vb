@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-' Job 8, and the rules that Save rests on: DonorTableAdapter, TableAdapterManager and DonorDBDataSet.
+' The donor data layer, and the rules that Save rests on: DonorTableAdapter, TableAdapterManager and DonorDBDataSet.
 Public Class DonorDataTests
 
     <Fact>

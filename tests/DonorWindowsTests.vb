@@ -1,4 +1,4 @@
-' Jobs 1 to 6: the DonorMisc1 and DonorMisc2 windows against the test DonorDB.
+' The DonorMisc1 and DonorMisc2 windows against the test DonorDB.
 Public Class DonorWindowsTests
 
     <Fact>

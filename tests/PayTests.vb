@@ -1,6 +1,6 @@
 Imports test1dno.basicPayDataSetTableAdapters
 
-' Jobs 7 and 9: the test1dno window and the pay data layer, in 005 and in its copy in 003.
+' The test1dno window and the pay data layer, in test1dno and in its copy in test1dnoData.
 Public Class PayTests
 
     <Fact>
@@ -39,7 +39,7 @@ Public Class PayTests
     <Fact>
     Public Sub CopyOfThePayDataLayerInTest1dnoDataWorksAlike()
         ClearPay()
-        Dim copy = Reflection.Assembly.LoadFrom(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "003_test1dno", "src", "bin", "Debug", "net48", "test1dnoData.dll"))
+        Dim copy = Reflection.Assembly.LoadFrom(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "test1dnoData", "bin", "Debug", "net48", "test1dnoData.dll"))
         UseTestSettings(copy.GetType("test1dno.My.MySettings"))
         Dim adapter As Object = Activator.CreateInstance(copy.GetType("test1dno.basicPayDataSetTableAdapters.payTableAdapter"))
         Assert.Equal(1, adapter.Insert("C1", "Cy", "H", 9.25D, CShort(8), Nothing))

@@ -1,6 +1,6 @@
 Imports System.Configuration
 
-' Job 10: each program's App.config points its data layer's My.Settings connection string at this machine,
+' Each program's App.config points its data layer's My.Settings connection string at this machine,
 ' in the section that Mono's settings provider reads: the one named after the settings class.
 Public Class SettingsTests
 
