@@ -42,9 +42,9 @@ Public Class PayTests
         Dim copy = Reflection.Assembly.LoadFrom(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "test1dnoData", "bin", "Debug", "net48", "test1dnoData.dll"))
         UseTestSettings(copy.GetType("test1dno.My.MySettings"))
         Dim adapter As Object = Activator.CreateInstance(copy.GetType("test1dno.basicPayDataSetTableAdapters.payTableAdapter"))
-        Assert.Equal(1, adapter.Insert("C1", "Cy", "H", 9.25D, CShort(8), Nothing))
+        Assert.Equal(1, adapter.Insert("C1", "Cy", "H", 9.25D, 8S, Nothing))
         Assert.Equal(9.25D, New payTableAdapter().GetData().FindByidno("C1").payperhr)
-        Assert.Equal(1, adapter.Delete("C1", "Cy", "H", 9.25D, CShort(8), Nothing))
+        Assert.Equal(1, adapter.Delete("C1", "Cy", "H", 9.25D, 8S, Nothing))
     End Sub
 
 End Class

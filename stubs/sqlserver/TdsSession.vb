@@ -12,7 +12,7 @@ Public Class TdsSession
     Private _transaction As Long
     Private _packetSize As Integer = 4096
     Private _out As New MemoryStream()
-    Private _w As New BinaryWriter(_out)
+    Private _writer As New BinaryWriter(_out)
 
     Public Sub New(client As TcpClient, catalogs As Catalogs)
         _client = client
@@ -89,8 +89,7 @@ Public Class TdsSession
     End Sub
 
     Private Sub SkipHeaders(r As BinaryReader)
-        Dim total = r.ReadInt32()
-        r.BaseStream.Position = total
+        r.BaseStream.Position = r.ReadInt32()
     End Sub
 
     Private Sub Prelogin()
@@ -99,12 +98,12 @@ Public Class TdsSession
         Dim offset = options.Length * 5 + 1
         For i = 0 To options.Length - 1
             Dim id As Byte = CByte(If(i = 3, 4, i))
-            _w.Write(New Byte() {id, CByte(offset >> 8), CByte(offset And &HFF), 0, CByte(options(i).Length)})
+            _writer.Write(New Byte() {id, CByte(offset >> 8), CByte(offset And &HFF), 0, CByte(options(i).Length)})
             offset += options(i).Length
         Next
-        _w.Write(CByte(&HFF))
+        _writer.Write(CByte(&HFF))
         For Each optionData In options
-            _w.Write(optionData)
+            _writer.Write(optionData)
         Next
     End Sub
 
@@ -168,7 +167,7 @@ Public Class TdsSession
     ' An RPC: sp_executesql (procedure id 10) with the statement, its declarations and its values.
     Private Sub Rpc(r As BinaryReader)
         Dim nameLength = r.ReadUInt16()
-        Dim procedure = If(nameLength = &HFFFF, "#" & r.ReadUInt16(), New String(r.ReadChars(nameLength)))
+        Dim procedure = If(nameLength = UShort.MaxValue, "#" & r.ReadUInt16(), New String(r.ReadChars(nameLength)))
         r.ReadUInt16() ' option flags
         Dim values As New List(Of KeyValuePair(Of String, Object))
         Do While r.BaseStream.Position < r.BaseStream.Length
@@ -214,9 +213,9 @@ Public Class TdsSession
                 Dim maxLength = r.ReadUInt16()
                 r.ReadBytes(5)
                 Dim encoding = If(type = &HE7 OrElse type = &HEF, System.Text.Encoding.Unicode, System.Text.Encoding.Latin1)
-                If maxLength <> &HFFFF Then
+                If maxLength <> UShort.MaxValue Then
                     Dim length = r.ReadUInt16()
-                    Return If(length = &HFFFF, Nothing, encoding.GetString(r.ReadBytes(length)))
+                    Return If(length = UShort.MaxValue, Nothing, encoding.GetString(r.ReadBytes(length)))
                 End If
                 If r.ReadUInt64() = UInt64.MaxValue Then Return Nothing
                 Dim text As New MemoryStream()
@@ -247,8 +246,7 @@ Public Class TdsSession
                     Next
                     Using reader = command.ExecuteReader()
                         If reader.FieldCount > 0 Then
-                            Dim rows = WriteRows(reader)
-                            Done(doneToken, &H10 Or more, SelectCommand, rows)
+                            Done(doneToken, &H10 Or more, SelectCommand, WriteRows(reader))
                         ElseIf reader.RecordsAffected >= 0 Then
                             Done(doneToken, &H10 Or more, CurrentCommand(statements(i)), reader.RecordsAffected)
                         Else
@@ -266,8 +264,8 @@ Public Class TdsSession
         Next
         If statements.Count = 0 AndAlso parameters Is Nothing Then Done(&HFD, 0, 0, 0)
         If parameters IsNot Nothing Then
-            _w.Write(CByte(&H79)) ' RETURNSTATUS
-            _w.Write(0)
+            _writer.Write(CByte(&H79)) ' RETURNSTATUS
+            _writer.Write(0)
             Done(&HFE, 0, 0, 0)
         End If
     End Sub
@@ -333,22 +331,22 @@ Public Class TdsSession
     Private Function WriteRows(reader As SqliteDataReader) As Long
         Dim hasRow = reader.Read()
         Dim columns = Describe(reader, hasRow)
-        _w.Write(CByte(&H81))
-        _w.Write(CUShort(columns.Count))
+        _writer.Write(CByte(&H81))
+        _writer.Write(CUShort(columns.Count))
         For Each column In columns
-            _w.Write(0) ' user type
-            _w.Write(CUShort(&H5)) ' nullable, read/write
-            _w.Write(column.Type)
+            _writer.Write(0) ' user type
+            _writer.Write(CUShort(&H5)) ' nullable, read/write
+            _writer.Write(column.Type)
             Select Case column.Type
-                Case &HE7, &HEF : _w.Write(CUShort(column.Size)) : _w.Write(Collation)
-                Case &H6A : _w.Write(CByte(column.Size)) : _w.Write(column.Precision) : _w.Write(column.Scale)
-                Case Else : _w.Write(CByte(column.Size))
+                Case &HE7, &HEF : _writer.Write(CUShort(column.Size)) : _writer.Write(Collation)
+                Case &H6A : _writer.Write(CByte(column.Size)) : _writer.Write(column.Precision) : _writer.Write(column.Scale)
+                Case Else : _writer.Write(CByte(column.Size))
             End Select
-            _w.Write(BVarChar(column.Name))
+            _writer.Write(BVarChar(column.Name))
         Next
         Dim rows As Long = 0
         Do While hasRow
-            _w.Write(CByte(&HD1))
+            _writer.Write(CByte(&HD1))
             For i = 0 To columns.Count - 1
                 WriteValue(columns(i), If(reader.IsDBNull(i), Nothing, reader.GetValue(i)))
             Next
@@ -362,38 +360,38 @@ Public Class TdsSession
         Select Case column.Type
             Case &HE7, &HEF
                 If value Is Nothing Then
-                    _w.Write(UShort.MaxValue)
+                    _writer.Write(UShort.MaxValue)
                 Else
                     Dim text = Encoding.Unicode.GetBytes(Convert.ToString(value, Globalization.CultureInfo.InvariantCulture))
-                    _w.Write(CUShort(text.Length))
-                    _w.Write(text)
+                    _writer.Write(CUShort(text.Length))
+                    _writer.Write(text)
                 End If
             Case Else
                 If value Is Nothing Then
-                    _w.Write(CByte(0))
+                    _writer.Write(CByte(0))
                     Return
                 End If
-                _w.Write(CByte(column.Size))
+                _writer.Write(CByte(column.Size))
                 Select Case column.Type
-                    Case &H6D : _w.Write(Convert.ToDouble(value, Globalization.CultureInfo.InvariantCulture))
+                    Case &H6D : _writer.Write(Convert.ToDouble(value, Globalization.CultureInfo.InvariantCulture))
                     Case &H6A
                         Dim number = Math.Round(Convert.ToDecimal(value, Globalization.CultureInfo.InvariantCulture), column.Scale, MidpointRounding.AwayFromZero)
                         Dim bits = Decimal.GetBits(Decimal.Truncate(Math.Abs(number) * CDec(Math.Pow(10, column.Scale))))
-                        _w.Write(CByte(If(number < 0, 0, 1)))
+                        _writer.Write(CByte(If(number < 0, 0, 1)))
                         For i = 0 To (column.Size - 1) \ 4 - 1
-                            _w.Write(If(i < 3, bits(i), 0))
+                            _writer.Write(If(i < 3, bits(i), 0))
                         Next
                     Case Else
-                        _w.Write(BitConverter.GetBytes(Convert.ToInt64(value)), 0, column.Size)
+                        _writer.Write(BitConverter.GetBytes(Convert.ToInt64(value)), 0, column.Size)
                 End Select
         End Select
     End Sub
 
     Private Sub Done(token As Byte, status As Integer, command As Short, count As Long)
-        _w.Write(token)
-        _w.Write(CUShort(status))
-        _w.Write(command)
-        _w.Write(count)
+        _writer.Write(token)
+        _writer.Write(CUShort(status))
+        _writer.Write(command)
+        _writer.Write(count)
     End Sub
 
     Private Sub ErrorToken(number As Integer, severity As Byte, message As String)
@@ -418,9 +416,9 @@ Public Class TdsSession
     End Sub
 
     Private Sub Token(type As Byte, body As Byte())
-        _w.Write(type)
-        _w.Write(CUShort(body.Length))
-        _w.Write(body)
+        _writer.Write(type)
+        _writer.Write(CUShort(body.Length))
+        _writer.Write(body)
     End Sub
 
     Private Shared Function Bytes(write As Action(Of BinaryWriter)) As Byte()
