@@ -1,10 +1,10 @@
 #!/usr/bin/env bash
 # Builds all six parts, the SQL Server stand-in and the tests, then runs the tests under Mono with
 # their own stand-in (127.0.0.1,14331) on a fresh data folder, and Xvfb when there is no display
-# (xvfb-run starts the tests once the X server answers).
+# (-noreset: an X server that resets when a client leaves sometimes refused the windows' connection).
 set -euo pipefail
 if [ -z "${DISPLAY:-}" ]; then
-  exec xvfb-run -a -s "-screen 0 1280x1024x24" "$0" "$@"
+  exec xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" "$0" "$@"
 fi
 cd "$(dirname "$0")"
 dotnet build Donors.slnx -nologo -v q
